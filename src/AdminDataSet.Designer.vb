@@ -650,3 +650,21 @@ Public Class AdminDataSet
         End Property
     End Class
 End Class
+
+Namespace AdminDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class AdminTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly _adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM Admin", Global.FinalCarRentalSystem.My.MySettings.Default.CarRentalConnectionString)
+        
+        Public Overridable Function Fill(ByVal dataTable As AdminDataSet.AdminDataTable) As Integer
+            Return Me._adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace

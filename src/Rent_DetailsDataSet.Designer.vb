@@ -1780,3 +1780,42 @@ Public Class Rent_DetailsDataSet
         End Property
     End Class
 End Class
+
+Namespace Rent_DetailsDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class RentTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly _adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM Rent", Global.FinalCarRentalSystem.My.MySettings.Default.CarRentalConnectionString)
+        
+        Private ReadOnly _builder As New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
+        
+        Public Overridable Function Fill(ByVal dataTable As Rent_DetailsDataSet.RentDataTable) As Integer
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataTable As Rent_DetailsDataSet.RentDataTable) As Integer
+            Return Me._adapter.Update(dataTable)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Rent_DetailsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly _adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM Rent_Details", Global.FinalCarRentalSystem.My.MySettings.Default.CarRentalConnectionString)
+        
+        Public Overridable Function Fill(ByVal dataTable As Rent_DetailsDataSet.Rent_DetailsDataTable) As Integer
+            Return Me._adapter.Fill(dataTable)
+        End Function
+    End Class
+End Namespace

@@ -842,3 +842,27 @@ Public Class ReturnDataSet
         End Property
     End Class
 End Class
+
+Namespace ReturnDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ReturnTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly _adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM [Return]", Global.FinalCarRentalSystem.My.MySettings.Default.CarRentalConnectionString)
+        
+        Private ReadOnly _builder As New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
+        
+        Public Overridable Function Fill(ByVal dataTable As ReturnDataSet.ReturnDataTable) As Integer
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataTable As ReturnDataSet.ReturnDataTable) As Integer
+            Return Me._adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace
