@@ -13,6 +13,8 @@ Public Class MainMenu
     End Sub
 
     Private Sub MainMenu_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RentCar.Close()
+        ReturnCar.Close()
         LogIn.txtUsername.Clear()
         LogIn.txtPassword.Clear()
         LogIn.Show()

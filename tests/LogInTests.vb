@@ -26,10 +26,14 @@ Public Class LogInTests
     End Sub
 
     <Fact>
-    Public Sub LogOutShowsLogInAgainWithFieldsEmpty()
+    Public Sub LogOutShowsLogInAgainWithFieldsEmptyAndClosesRentAndReturn()
         Dim form = LogIn("admin", "admin")
+        Shown(Of MainMenu)().btnRentCar.PerformClick()
+        Shown(Of MainMenu)().btnReturnCar.PerformClick()
         Shown(Of MainMenu)().btnLogOut.PerformClick()
         Assert.Null(Shown(Of MainMenu)())
+        Assert.Null(Shown(Of RentCar)())
+        Assert.Null(Shown(Of ReturnCar)())
         Assert.True(form.Visible)
         Assert.Equal("", form.txtUsername.Text)
         Assert.Equal("", form.txtPassword.Text)
